@@ -1,0 +1,63 @@
+Partial Class PMACS48Vintload
+    Inherits System.Windows.Forms.Form
+#Region "Windows Form Designer generated code "
+    Public WithEvents _IntLoad48Switch_3 As System.Windows.Forms.Label
+    Public WithEvents _IntLoad48Switch_2 As System.Windows.Forms.Label
+    Public WithEvents _IntLoad48Switch_1 As System.Windows.Forms.Label
+    Public WithEvents _Switch48_0 As System.Windows.Forms.Label
+    Public WithEvents _IntLoad48Switch_0 As System.Windows.Forms.Label
+    Public WithEvents Line22 As System.Windows.Forms.Label
+    Public WithEvents Line21 As System.Windows.Forms.Label
+    Public WithEvents Line20 As System.Windows.Forms.Label
+    Public WithEvents Line19 As System.Windows.Forms.Label
+    Public WithEvents Line18 As System.Windows.Forms.Label
+    Public WithEvents Line17 As System.Windows.Forms.Label
+    Public WithEvents Line16 As System.Windows.Forms.Label
+    Public WithEvents Line15 As System.Windows.Forms.Label
+    Public WithEvents Line14 As System.Windows.Forms.Label
+    Public WithEvents Line13 As System.Windows.Forms.Label
+    Public WithEvents Line12 As System.Windows.Forms.Label
+    Public WithEvents Line11 As System.Windows.Forms.Label
+    Public WithEvents Line10 As System.Windows.Forms.Label
+    Public WithEvents Line9 As System.Windows.Forms.Label
+    Public WithEvents Line8 As System.Windows.Forms.Label
+    Public WithEvents Line7 As System.Windows.Forms.Label
+    Public WithEvents Line6 As System.Windows.Forms.Label
+    Public WithEvents Line5 As System.Windows.Forms.Label
+    Public WithEvents Line4 As System.Windows.Forms.Label
+    Public WithEvents Line3 As System.Windows.Forms.Label
+    Public WithEvents Line2 As System.Windows.Forms.Label
+    Public WithEvents Line1 As System.Windows.Forms.Label
+    Public WithEvents I48 As Microsoft.VisualBasic.Compatibility.VB6.LabelArray
+    Public WithEvents Int48ILimit As Microsoft.VisualBasic.Compatibility.VB6.TextBoxArray
+    Public WithEvents Int48V As Microsoft.VisualBasic.Compatibility.VB6.TextBoxArray
+    Public WithEvents Int48VSwitchConfirm As Microsoft.VisualBasic.Compatibility.VB6.ButtonArray
+    Public WithEvents IntLoad48 As Microsoft.VisualBasic.Compatibility.VB6.PanelArray
+    Public WithEvents IntLoad48Close As Microsoft.VisualBasic.Compatibility.VB6.ButtonArray
+    Public WithEvents IntLoad48Config As Microsoft.VisualBasic.Compatibility.VB6.GroupBoxArray
+    Public WithEvents IntLoad48ILimit As Microsoft.VisualBasic.Compatibility.VB6.LabelArray
+    Public WithEvents IntLoad48Send As Microsoft.VisualBasic.Compatibility.VB6.ButtonArray
+    Public WithEvents IntLoad48Switch As Microsoft.VisualBasic.Compatibility.VB6.LabelArray
+    Public WithEvents IntLoad48SwitchClose As Microsoft.VisualBasic.Compatibility.VB6.RadioButtonArray
+    Public WithEvents IntLoad48SwitchOpen As Microsoft.VisualBasic.Compatibility.VB6.RadioButtonArray
+    Public WithEvents IntLoad48V As Microsoft.VisualBasic.Compatibility.VB6.LabelArray
+    Public WithEvents IntLoad48VSwitch As Microsoft.VisualBasic.Compatibility.VB6.GroupBoxArray
+    Public WithEvents Label1 As Microsoft.VisualBasic.Compatibility.VB6.LabelArray
+    Public WithEvents LabelIntLoad48 As Microsoft.VisualBasic.Compatibility.VB6.LabelArray
+    Public WithEvents LoadID48Int As Microsoft.VisualBasic.Compatibility.VB6.TextBoxArray
+    Public WithEvents Load_48IntI As Microsoft.VisualBasic.Compatibility.VB6.TextBoxArray
+    Public WithEvents Switch48 As Microsoft.VisualBasic.Compatibility.VB6.LabelArray
+    Public WithEvents SwitchClose48Int As Microsoft.VisualBasic.Compatibility.VB6.RadioButtonArray
+    Public WithEvents SwitchOpen48Int As Microsoft.VisualBasic.Compatibility.VB6.RadioButtonArray
+    Public WithEvents V48 As Microsoft.VisualBasic.Compatibility.VB6.LabelArray
+    Public WithEvents mnuAbout As System.Windows.Forms.MenuItem
+    Public WithEvents mnuHelp As System.Windows.Forms.MenuItem
+    Friend WithEvents mnuReload As System.Windows.Forms.MenuItem
+    Friend WithEvents mnuDefault As System.Windows.Forms.MenuItem
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents Label15 As System.Windows.Forms.Label
+    Friend WithEvents Int48VBusPower As System.Windows.Forms.Label
+    Public WithEvents DateTime As System.Windows.Forms.Label
+    Friend WithEvents Label21 As System.Windows.Forms.Label
+#End Region 
+End Class
