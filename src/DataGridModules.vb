@@ -1265,6 +1265,10 @@ Module DataGridModules
     End Sub
 
 
+
+End Module
+
+Namespace marsDataGrid
     ' DataGrid whose vertical scroll position can be read and set.
     Public Class marsScrollDataGrid
         Inherits Windows.Forms.DataGrid
@@ -1289,5 +1293,4 @@ Module DataGridModules
             End Set
         End Property
     End Class
-
-End Module
+End Namespace

@@ -143,6 +143,16 @@ Module DataStructures
         Dim GF48LowSetpoint As Double
     End Structure
 
+    ''' <summary>
+    ''' The state of a load's channel as LoadData works it out: ON with the switch closed, OFF with
+    ''' it open, ISOLATED when the deadface is open whatever the switch says.
+    ''' </summary>
+    Public Enum LoadState
+        ISOLATED = -1
+        OFF = 0
+        [ON] = 1
+    End Enum
+
     Public Structure Sensor
         Dim SensorName As String
         Dim SensorValue As Double

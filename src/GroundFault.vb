@@ -49,8 +49,10 @@ Module GroundFault
                 Exit While
             End If
 
-            PMACSmain.DefInstance.LabelDebugThreads.Text = "busStrGF=" & busStringForGroundFaultMeasure
-            PMACSgroundfault.DefInstance.LabelDebugThreads.Text = "busStrGF=" & busStringForGroundFaultMeasure
+            OnUiThread(Sub()
+                           PMACSmain.DefInstance.LabelDebugThreads.Text = "busStrGF=" & busStringForGroundFaultMeasure
+                           PMACSgroundfault.DefInstance.LabelDebugThreads.Text = "busStrGF=" & busStringForGroundFaultMeasure
+                       End Sub)
 
             Try
                 ThreadVersionGFDetection(busStringForGroundFaultMeasure)
@@ -59,7 +61,7 @@ Module GroundFault
                 If Not activeFlag Then
                     ' Initialization runs only after a measurement succeeds and only while
                     ' activeFlag is False.
-                    GFInitialize(Science)
+                    OnUiThread(Sub() GFInitialize(Science))
                 End If
 
                 ' This is reached only if the measurement and the initialization both completed
@@ -77,9 +79,87 @@ Module GroundFault
                 myErrMsg = myErrMsg & ex.ToString()
                 ' MsgBox blocks this thread until it is dismissed. The loop then retries the
                 ' measurement.
-                errorReturnVal = MsgBox(myErrMsg, MsgBoxStyle.OkOnly, "Error Getting Ground Fault Data")
+                OnUiThread(Sub() errorReturnVal = MsgBox(myErrMsg, MsgBoxStyle.OkOnly, "Error Getting Ground Fault Data"))
             End Try
 
         End While
+    End Sub
+
+    ''' <summary>
+    ''' One ground-fault measurement on bus: "v400", "v400r", "v48", "v48r" or "test". The bus's
+    ''' relay is drawn closed while it is measured; the current (uA) from the service is compared
+    ''' with that bus's set point, and a current above it is reported as a ground fault.
+    ''' </summary>
+    Public Sub ThreadVersionGFDetection(ByVal bus As String)
+        Dim MyService As New load_service
+        Dim gf As PMACSgroundfault = PMACSgroundfault.DefInstance
+        Dim busName As String
+        Dim setpoint As Double
+        Dim relayOpen, relayClosed As VBTrain.GraphicalObjects.Shape
+        Dim current As Integer
+        Dim faulted As Boolean
+
+        Select Case bus
+            Case "v400"
+                busName = "400V" : setpoint = Science.GF400HighSetpoint
+                relayOpen = gf.GFSwitchAOpen : relayClosed = gf.GFSwitchAClose
+            Case "v400r"
+                busName = "400V Return" : setpoint = Science.GF400LowSetpoint
+                relayOpen = gf.GFSwitchBOpen : relayClosed = gf.GFSwitchBClose
+            Case "v48"
+                busName = "48V" : setpoint = Science.GF48HighSetpoint
+                relayOpen = gf.GFSwitchCOpen : relayClosed = gf.GFSwitchCClose
+            Case "v48r"
+                busName = "48V Return" : setpoint = Science.GF48LowSetpoint
+                relayOpen = gf.GFSwitchDOpen : relayClosed = gf.GFSwitchDClose
+            Case "test"
+                busName = "Test" : setpoint = Science.GFTestSetpoint
+                relayOpen = gf.GFSwitchEOpen : relayClosed = gf.GFSwitchEClose
+            Case Else
+                Throw New ArgumentException("No ground-fault relay for bus """ & bus & """.")
+        End Select
+
+        OnUiThread(Sub()
+                       gf.GFBus.Text = busName
+                       relayOpen.Visible = False
+                       relayClosed.Visible = True
+                   End Sub)
+        Try
+            ' The relay settles before the current is read; this also paces the measuring thread.
+            System.Threading.Thread.Sleep(1000)
+            current = MyService.checkGF(bus)
+        Finally
+            OnUiThread(Sub()
+                           relayClosed.Visible = False
+                           relayOpen.Visible = True
+                       End Sub)
+        End Try
+
+        faulted = current > setpoint
+        Select Case bus
+            Case "v400"
+                GFCurrent400V = current : GF400V = faulted
+            Case "v400r"
+                GFCurrent400VR = current : GF400VR = faulted
+            Case "v48"
+                GFCurrent48V = current : GF48V = faulted
+            Case "v48r"
+                GFCurrent48VR = current : GF48VR = faulted
+        End Select
+        ' The test switch injects its own fault, so a test names no faulted bus.
+        If faulted And bus <> "test" Then Science.FaultedBus = busName
+        mostRecentGFCurrent = current
+
+        OnUiThread(Sub()
+                       gf.GFCurrent.Text = CStr(current) & " uA"
+                       If faulted Then
+                           gf.GFDetect.Text = "Ground Fault Detected on " & busName
+                           gf.GFIsolate.Visible = bus <> "test"
+                           gf.GFRestart.Visible = True
+                           PMACSstartup.DefInstance.TimerCheckGfNoWait.Enabled = False
+                       Else
+                           gf.GFDetect.Text = "No Ground Fault Detected"
+                       End If
+                   End Sub)
     End Sub
 End Module

@@ -654,7 +654,12 @@ Module Initialization
             ' The sleep comes before each poll, so the first read starts 700 ms after the thread
             ' starts. The period is 700 ms plus the time of all service calls.
             System.Threading.Thread.Sleep(700)
+            If wantAbortLoadDataThread Then
+                Exit While
+            End If
             Try
+                ' The poll and its screen work run on the UI thread; only the wait stays here.
+                OnUiThread(Sub()
                 ' Any exception from a service call or an index inside LoadData lands in the Catch
                 ' below. The rest of that pass is skipped, and values already copied keep their
                 ' new contents.
@@ -686,6 +691,7 @@ Module Initialization
                 'Then Calls initialization to update Ext/Int Loads page
 
                 LoadSEGrid(SensorUTCTime)
+                           End Sub)
 
             Catch ex As Exception
                 ' The beep sounds before the error box is built and shown.
@@ -701,7 +707,7 @@ Module Initialization
 
                 ' MsgBox blocks this thread until OK is pressed, so polling pauses and error boxes
                 ' do not pile up while the server is down.
-                ErrInt = MsgBox(ErrStr, MsgBoxStyle.OKOnly, "Error Getting Data")
+                OnUiThread(Sub() ErrInt = MsgBox(ErrStr, MsgBoxStyle.OKOnly, "Error Getting Data"))
 
             End Try
         End While
@@ -1258,5 +1264,39 @@ Module Initialization
 
 
     End Function
+
+    ''' <summary>
+    ''' Sends one internal load's panel to the service: state 1 with its switch closed, else 0, and
+    ''' its current limit in amps, which the service counts in thousandths. A limit that is not a
+    ''' number is refused with a message, nothing is sent and False comes back.
+    ''' </summary>
+    Public Function SendIntLoad(ByVal LoadNum As Integer, ByVal SwitchClosed As Boolean, ByVal LimitText As String) As Boolean
+
+        If Not IsNumeric(LimitText) Then
+            MsgBox("The current limit """ & LimitText & """ is not a number.", MsgBoxStyle.Exclamation, "Invalid Current Limit")
+            Return False
+        End If
+
+        Dim ServiceL As New edu.bellanex.calveto.pmacs.load_service()
+        Dim LoadLC As New edu.bellanex.calveto.pmacs.loadUpdateType
+
+        LoadLC.state = IIf(SwitchClosed, 1, 0)
+        LoadLC.current_limit = CInt(CDbl(LimitText) * 1000)
+        ServiceL.setLoad("/1/internal/" & CStr(LoadNum), LoadLC)
+        Return True
+
+    End Function
+
+    ''' <summary>
+    ''' Runs screen work on the UI thread, the start-up form's, and waits for it. The worker threads
+    ''' hand all their control work over this way.
+    ''' </summary>
+    Public Sub OnUiThread(ByVal work As MethodInvoker)
+        If PMACSstartup.DefInstance.InvokeRequired Then
+            PMACSstartup.DefInstance.Invoke(work)
+        Else
+            work()
+        End If
+    End Sub
 
 End Module

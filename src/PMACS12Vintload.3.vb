@@ -3,10 +3,6 @@ Option Explicit On
 Partial Friend Class PMACS12Vintload
 	Inherits System.Windows.Forms.Form
 	
-	Public WithEvents ConE As System.Windows.Forms.Label
-	Public WithEvents IntLoad12 As Microsoft.VisualBasic.Compatibility.VB6.PanelArray
-	Public WithEvents IntLoad12Config As Microsoft.VisualBasic.Compatibility.VB6.GroupBoxArray
-	Public WithEvents LabelIntLoad12 As Microsoft.VisualBasic.Compatibility.VB6.LabelArray
 	
 	Public Shared Property DefInstance() As PMACS12Vintload
 		Get

@@ -103,4 +103,48 @@ Friend Class PMACS5Vintload
 
     End Sub
 
+    ''' <summary>
+    ''' Sends the load's panel to the service and closes it; an invalid limit keeps it open.
+    ''' </summary>
+    Private Sub IntLoad5Send_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+        Dim Index As Short = IntLoad5Send.GetIndex(eventSender)
+
+        If SendIntLoad(Index + 1, IntLoad5SwitchClose(Index).Checked, Int5ILimit(Index).Text) Then
+            IntLoad5Config(Index).Visible = False
+            activeFlag = False
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Clearing activeFlag lets LoadData redraw the screen again.
+    ''' </summary>
+    Private Sub IntLoad5Close_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+        Dim Index As Short = IntLoad5Close.GetIndex(eventSender)
+
+        IntLoad5Config(Index).Visible = False
+        activeFlag = False
+    End Sub
+
+    Private Sub Switch5_DoubleClick(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+        Dim Index As Short = Switch5.GetIndex(eventSender)
+
+        IntLoad5_DoubleClick(IntLoad5(Index), eventArgs)
+    End Sub
+
+    Private Sub mnuReload_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+        Dim Y As Integer
+        LoadData(Y)
+    End Sub
+
+    ''' <summary>
+    ''' Gives each 5 V load the default current limit set at start-up, keeping its switch as it is.
+    ''' </summary>
+    Private Sub mnuDefault_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+        Dim LoadCnt As Short
+
+        For LoadCnt = 0 To 1
+            SendIntLoad(LoadCnt + 1, IntLoads5(LoadCnt).Load5S, CStr(IntLoads5(LoadCnt).DefaultCurrentLimit))
+        Next LoadCnt
+    End Sub
+
 End Class

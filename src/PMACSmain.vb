@@ -654,4 +654,76 @@ Partial Friend Class PMACSmain
         System.Web.Mail.SmtpMail.Send(message)
     End Sub
 
+    Private Sub mnuAboutMars_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+        MsgBox("The science node is an undersea observatory node. It takes power from the shore station over the cable, converts it in medium-voltage converter A or B and hands it on to the science loads on its 400 V and 48 V external buses and to its own 48 V, 12 V and 5 V internal loads.", MsgBoxStyle.Information, "About the Science Node")
+    End Sub
+
+    Private Sub mnuAboutPMACS_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+        MsgBox("PMACS, the Power Monitoring and Control System, watches and switches the power of the science node: the shore power supply, the external and internal loads, the buses, the converters, the engineering sensors and the ground-fault detector. It also estimates the state of the cable and keeps an operations log.", MsgBoxStyle.Information, "About PMACS")
+    End Sub
+
+    Private Sub close_Renamed_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+        OpenSciNode.Visible = False
+    End Sub
+
+    ''' <summary>
+    ''' Opens the screen chosen in the selection box as its Science Node menu item does. With no
+    ''' choice made, the box stays open.
+    ''' </summary>
+    Private Sub confirm_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+        Dim openScreen As EventHandler
+        If ExtLoad.Checked Then
+            openScreen = AddressOf mnuExtLoad_Click
+        ElseIf IntLoad.Checked Then
+            openScreen = AddressOf mnuIntload_Click
+        ElseIf IntLoad48.Checked Then
+            openScreen = AddressOf mnuIntLoad48_Click
+        ElseIf IntLoad12.Checked Then
+            openScreen = AddressOf mnuIntLoad12_Click
+        ElseIf IntLoad5.Checked Then
+            openScreen = AddressOf mnuIntLoad5_Click
+        ElseIf EngSensor.Checked Then
+            openScreen = AddressOf mnuEngSensor_Click
+        Else
+            MsgBox("Choose a load or the engineering sensor display first.", MsgBoxStyle.Exclamation, "Nothing Chosen")
+            Exit Sub
+        End If
+        ' The box is hidden first, since the external loads screen opens modal.
+        OpenSciNode.Visible = False
+        openScreen(eventSender, eventArgs)
+    End Sub
+
+    ''' <summary>
+    ''' Closing the start-up window stops both worker threads (PMACSstartup_Closing) and ends the
+    ''' program.
+    ''' </summary>
+    Private Sub mnuExit_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+        PMACSstartup.DefInstance.Close()
+    End Sub
+
+    Private Sub mnuDisconnectExtLoad_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+        Dim Y As Integer
+        DisconnectExtLoad(Y)
+    End Sub
+
+    Private Sub mnuDisconnectIntLoad_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+        Dim Y As Integer
+        DisconnectIntLoad(Y)
+    End Sub
+
+    ''' <summary>
+    ''' Asks both workers to stop and waits for them. The wait keeps handling window messages,
+    ''' because a worker may be waiting for this thread to run its screen work.
+    ''' </summary>
+    Public Sub StopWorkerThreads()
+        Variables.wantAbortGfCheckThread = True
+        Variables.wantAbortLoadDataThread = True
+        For Each worker As Thread In New Thread() {threadLoadData, threadGfMeasure}
+            While worker IsNot Nothing AndAlso worker.IsAlive
+                Application.DoEvents()
+                Thread.Sleep(10)
+            End While
+        Next
+    End Sub
+
 End Class

@@ -12,6 +12,9 @@ Friend Class PMACSstartup
 	''' must keep this attribute.
 	''' </summary>
 	<System.STAThread()> Public Shared Sub Main()
+		' Without the Windows Forms synchronization context, a SOAP call made on the UI thread
+		' cannot end up waiting on that same thread.
+		WindowsFormsSynchronizationContext.AutoInstall = False
 		System.Windows.Forms.Application.Run(New PMACSstartup())
 	End Sub
 
@@ -235,6 +238,13 @@ Friend Class PMACSstartup
         End Try
 
     End Sub
+    ''' <summary>
+    ''' Closing the window stops both worker threads, so nothing keeps the process alive after it.
+    ''' </summary>
+    Private Sub PMACSstartup_Closing(ByVal eventSender As System.Object, ByVal eventArgs As System.ComponentModel.CancelEventArgs)
+        PMACSmain.DefInstance.StopWorkerThreads()
+    End Sub
+
     Private Sub TimerCheckGfNoWait_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TimerCheckGfNoWait.Tick
         Dim msg As String
 
@@ -336,6 +346,7 @@ Module Variables
     Public gotNewGfMeasurement As Boolean
     Public mostRecentGFCurrent As Integer  'this gets set by the successful completion of a thread
     Public wantAbortGfCheckThread As Boolean
+    Public wantAbortLoadDataThread As Boolean
 
     Public DatasetForShoreData As New System.Data.DataSet
     Public TableShoreData As DataTable
