@@ -1287,8 +1287,14 @@ Namespace marsDataGrid
             Set(ByVal Value As Int32)
                 ' Setting the property sends the grid a made-up large-increment scroll event
                 ' carrying the given value, so it scrolls as if the user had moved the bar.
-                ' Callers pass 999999, a position past any row count here, so the grid ends on its
-                ' newest rows.
+                ' Callers pass 999999, a position past any row count here; the grid does not clamp
+                ' it, so it is held to the newest row and to the bar's last position, which shows
+                ' the newest rows.
+                Dim lastRow As Int32 = -1
+                If Not Me.DataSource Is Nothing AndAlso Not Me.BindingContext Is Nothing Then
+                    lastRow = Me.BindingContext(Me.DataSource, Me.DataMember).Count - 1
+                End If
+                Value = Math.Max(0, Math.Min(Value, Math.Min(lastRow, Me.VertScrollBar.Maximum - Me.VertScrollBar.LargeChange + 1)))
                 GridVScrolled(Me, New System.Windows.Forms.ScrollEventArgs(ScrollEventType.LargeIncrement, Value))
             End Set
         End Property

@@ -20,9 +20,11 @@ Namespace edu.bellanex.calveto.pmacs
         
         Public Sub New()
             MyBase.New
-            ' Every new instance starts at this endpoint. To target another host, set Url after
-            ' construction and before the first call.
+            ' Every new instance starts at this endpoint unless the application's configuration
+            ' names another in its appSettings entry LoadServiceUrl.
             Me.Url = "http://pmacs.example:8080/pmacs"
+            Dim configuredUrl As String = System.Configuration.ConfigurationManager.AppSettings("LoadServiceUrl")
+            If Not String.IsNullOrEmpty(configuredUrl) Then Me.Url = configuredUrl
         End Sub
         
         ''' <summary>
