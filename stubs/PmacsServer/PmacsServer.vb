@@ -162,15 +162,15 @@ Public Module PmacsServer
                 Return "<return><current>" & ShoreMilliamps() & "</current><voltage>" & If(ShoreOn, ShoreVolts, 0) & "</voltage><state>" & If(ShoreOn, 1, 0) & "</state><tc>" & ShoreTc & "</tc></return>"
             Case "setSPSState"
                 ShoreOn = Integer.Parse(Parameter(calls, body, "value").Value) <> 0
-                Return "<return>shore supply " & If(ShoreOn, "on", "off") & "</return>"
+                Return "<return xsi:type=""xsd:string"">shore supply " & If(ShoreOn, "on", "off") & "</return>"
             Case "setSPSVoltage"
                 ShoreVolts = Integer.Parse(Parameter(calls, body, "value").Value)
-                Return "<return>shore voltage " & ShoreVolts & " V</return>"
+                Return "<return xsi:type=""xsd:string"">shore voltage " & ShoreVolts & " V</return>"
             Case "setSPSCurrent"
                 ShoreLimit = Integer.Parse(Parameter(calls, body, "value").Value)
-                Return "<return>shore current limit " & ShoreLimit & " mA</return>"
+                Return "<return xsi:type=""xsd:string"">shore current limit " & ShoreLimit & " mA</return>"
             Case "checkGF"
-                Return "<return>" & GroundFaultMicroamps(Parameter(calls, body, "id").Value) & "</return>"
+                Return "<return xsi:type=""xsd:int"">" & GroundFaultMicroamps(Parameter(calls, body, "id").Value) & "</return>"
         End Select
         Throw New NotSupportedException("No method " & calls.Name.LocalName)
     End Function

@@ -15,6 +15,7 @@ Friend Module Node
     Public ReadOnly DataFolder As String = Path.Combine(Folder, "C:", "MARS PMACS 03_29_05")
 
     Private server As Process
+    Private ReadOnly answered As New List(Of String)
     Private uiThread As Thread
     Private startup As PMACSstartup
 
@@ -54,6 +55,7 @@ Friend Module Node
         Dim started As New ManualResetEvent(False)
         uiThread = New Thread(Sub()
                                   WindowsFormsSynchronizationContext.AutoInstall = False
+                                  AnswerMessageBoxes()
                                   startup = PMACSstartup.DefInstance
                                   AddHandler startup.Load, Sub()
                                                                KeepStartupEstimate()
@@ -93,32 +95,34 @@ Friend Module Node
     End Sub
 
     ''' <summary>
-    ''' Runs the steps on the UI thread and answers every message box they show with its default
-    ''' button; returns the boxes' captions.
+    ''' Runs the steps on the UI thread and returns the captions of the message boxes they showed;
+    ''' every box is answered with its default button.
     ''' </summary>
     Public Function MessageBoxes(ByVal steps As Action) As List(Of String)
-        Dim captions As New List(Of String)
+        Dim first As Integer = answered.Count
         Dim failure As ExceptionDispatchInfo = Nothing
         startup.Invoke(New MethodInvoker(Sub()
-                                             Dim answer As New System.Windows.Forms.Timer With {.Interval = 50}
-                                             AddHandler answer.Tick, Sub()
-                                                                         For Each box As Form In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.GetType().Name.Contains("MessageBox")).ToList()
-                                                                             captions.Add(box.Text)
-                                                                             box.Close()
-                                                                         Next
-                                                                     End Sub
-                                             answer.Start()
                                              Try
                                                  steps()
                                              Catch ex As Exception
                                                  failure = ExceptionDispatchInfo.Capture(ex)
-                                             Finally
-                                                 answer.Dispose()
                                              End Try
                                          End Sub))
         If failure IsNot Nothing Then failure.Throw()
-        Return captions
+        Return answered.Skip(first).ToList()
     End Function
+
+    ''' <summary>Answers every message box the program shows, keeping its caption.</summary>
+    Private Sub AnswerMessageBoxes()
+        Dim answer As New System.Windows.Forms.Timer With {.Interval = 50}
+        AddHandler answer.Tick, Sub()
+                                    For Each box As Form In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.GetType().Name.Contains("MessageBox")).ToList()
+                                        answered.Add(box.Text)
+                                        box.Close()
+                                    Next
+                                End Sub
+        answer.Start()
+    End Sub
 
     ''' <summary>Raises a control's Click or DoubleClick as a user's click does.</summary>
     Public Sub Click(ByVal target As Control, Optional ByVal eventName As String = "Click")
