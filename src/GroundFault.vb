@@ -162,4 +162,24 @@ Module GroundFault
                        End If
                    End Sub)
     End Sub
+
+    ''' <summary>
+    ''' Takes the high and low ground-fault set points of the "400V" or "48V" bus from a screen's
+    ''' boxes and redraws every screen that shows them. An entry that is not a number changes
+    ''' nothing.
+    ''' </summary>
+    Public Function SetGFSetpoints(ByVal bus As String, ByVal HighText As String, ByVal LowText As String) As Boolean
+        If Not NumberEntered(HighText, "Invalid Set Point") OrElse Not NumberEntered(LowText, "Invalid Set Point") Then
+            Return False
+        End If
+        If bus = "400V" Then
+            Science.GF400HighSetpoint = CDbl(HighText)
+            Science.GF400LowSetpoint = CDbl(LowText)
+        Else
+            Science.GF48HighSetpoint = CDbl(HighText)
+            Science.GF48LowSetpoint = CDbl(LowText)
+        End If
+        GFInitialize(Science)
+        Return True
+    End Function
 End Module

@@ -608,7 +608,7 @@ Module Initialization
 
         PMACS5Vintload.DefInstance.Int5V(IntLoads.Loadindex - 1).Text = CStr(IntLoads.LoadVoltage)
         PMACS5Vintload.DefInstance.Int5ILimit(IntLoads.Loadindex - 1).Text = CStr(IntLoads.LoadCurrentLimit)
-        PMACS5Vintload.DefInstance.Int5ILimit(IntLoads.Loadindex - 1).Text = CStr(IntLoads.LoadCurrentLimit)
+        PMACSintload.DefInstance.Int5ILimit(IntLoads.Loadindex - 1).Text = CStr(IntLoads.LoadCurrentLimit)
 
     End Function
     ''' <summary>
@@ -1272,8 +1272,7 @@ Module Initialization
     ''' </summary>
     Public Function SendIntLoad(ByVal LoadNum As Integer, ByVal SwitchClosed As Boolean, ByVal LimitText As String) As Boolean
 
-        If Not IsNumeric(LimitText) Then
-            MsgBox("The current limit """ & LimitText & """ is not a number.", MsgBoxStyle.Exclamation, "Invalid Current Limit")
+        If Not NumberEntered(LimitText, "Invalid Current Limit") Then
             Return False
         End If
 
@@ -1285,6 +1284,17 @@ Module Initialization
         ServiceL.setLoad("/1/internal/" & CStr(LoadNum), LoadLC)
         Return True
 
+    End Function
+
+    ''' <summary>
+    ''' True when an operator's entry is a number; otherwise says so under the given caption.
+    ''' </summary>
+    Public Function NumberEntered(ByVal Text As String, ByVal Caption As String) As Boolean
+        If IsNumeric(Text) Then
+            Return True
+        End If
+        MsgBox("""" & Text & """ is not a number.", MsgBoxStyle.Exclamation, Caption)
+        Return False
     End Function
 
     ''' <summary>

@@ -70,4 +70,42 @@ Partial Friend Class PMACS12Vintload
 	Private Sub _LabelIntLoad12_2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles _LabelIntLoad12_2.Click
 		
 	End Sub
+
+	''' <summary>
+	''' Sends the load's panel to the service and closes it; an invalid limit keeps it open.
+	''' </summary>
+	Private Sub IntLoad12Send_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles IntLoad12Send.Click
+		Dim Index As Short = IntLoad12Send.GetIndex(eventSender)
+
+		If SendIntLoad(Index + 3, IntLoad12SwitchClose(Index).Checked, Int12ILimit(Index).Text) Then
+			IntLoad12Config(Index).Visible = False
+			activeFlag = False
+		End If
+	End Sub
+
+	Private Sub IntLoad12Close_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles IntLoad12Close.Click
+		IntLoad12Config(IntLoad12Close.GetIndex(eventSender)).Visible = False
+		activeFlag = False
+	End Sub
+
+	Private Sub Switch12_DoubleClick(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Switch12.Click, Switch12.DoubleClick
+		IntLoad12_DoubleClick(IntLoad12(Switch12.GetIndex(eventSender)), eventArgs)
+	End Sub
+
+	Private Sub mnuReload_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles mnuReload.Click
+		Dim Y As Integer
+		LoadData(Y)
+	End Sub
+
+	''' <summary>
+	''' Gives each 12 V load the default current limit set at start-up, keeping its switch as it is.
+	''' </summary>
+	Private Sub mnuDefault_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles mnuDefault.Click
+		Dim LoadCnt As Short
+
+		For LoadCnt = 0 To 6
+			SendIntLoad(LoadCnt + 3, IntLoads12(LoadCnt).Load12S, CStr(IntLoads12(LoadCnt).DefaultCurrentLimit))
+		Next LoadCnt
+	End Sub
+
 End Class

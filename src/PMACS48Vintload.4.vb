@@ -58,4 +58,42 @@ Partial Friend Class PMACS48Vintload
         i = IntLoad48Initialize(IntLoads48(Index))
         IntLoad48Config(Index).Visible = True
     End Sub
+
+    ''' <summary>
+    ''' Sends the load's panel to the service and closes it; an invalid limit keeps it open.
+    ''' </summary>
+    Private Sub IntLoad48Send_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles IntLoad48Send.Click
+        Dim Index As Short = IntLoad48Send.GetIndex(eventSender)
+
+        If SendIntLoad(Index + 10, IntLoad48SwitchClose(Index).Checked, Int48ILimit(Index).Text) Then
+            IntLoad48Config(Index).Visible = False
+            activeFlag = False
+        End If
+    End Sub
+
+    Private Sub IntLoad48Close_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles IntLoad48Close.Click
+        IntLoad48Config(IntLoad48Close.GetIndex(eventSender)).Visible = False
+        activeFlag = False
+    End Sub
+
+    Private Sub Switch48_DoubleClick(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Switch48.Click, Switch48.DoubleClick
+        IntLoad48_DoubleClick(IntLoad48(Switch48.GetIndex(eventSender)), eventArgs)
+    End Sub
+
+    Private Sub mnuReload_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles mnuReload.Click
+        Dim Y As Integer
+        LoadData(Y)
+    End Sub
+
+    ''' <summary>
+    ''' Gives each 48 V load the default current limit set at start-up, keeping its switch as it is.
+    ''' </summary>
+    Private Sub mnuDefault_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles mnuDefault.Click
+        Dim LoadCnt As Short
+
+        For LoadCnt = 0 To 6
+            SendIntLoad(LoadCnt + 10, IntLoads48(LoadCnt).Load48S, CStr(IntLoads48(LoadCnt).DefaultCurrentLimit))
+        Next LoadCnt
+    End Sub
+
 End Class

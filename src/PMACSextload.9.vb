@@ -23,13 +23,9 @@ Partial Friend Class PMACSextload
 		activeFlag = True
 		Dim I As Integer
 		
-		' Loads are indexed 0 to 7, so every control array used here must have elements 0 through
-		' 7.
+		' Loads are indexed 0 to 7. The per-load switch and deadface boxes have no elements on
+		' this screen, so only the load panels are hidden.
 		For I = 0 To 7
-			ExtLoad400VSwitch(I).Visible = False
-			ExtLoad48VSwitch(I).Visible = False
-			ExtLoad48VDeadface(I).Visible = False
-			ExtLoad400VDeadface(I).Visible = False
 			LoadConfig(I).Visible = False
 		Next I
 
@@ -165,4 +161,102 @@ Partial Friend Class PMACSextload
 		End If
 	End Sub
 	
+
+	''' <summary>
+	''' Sends both sides of the load's panel to the service, the ids GroundFault.GFIsolation uses,
+	''' and closes it. A limit that is not a number keeps the panel open and sends nothing.
+	''' </summary>
+	Private Sub LoadSend_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles LoadSend.Click
+		Dim index As Short = LoadSend.GetIndex(eventSender)
+		Dim ServiceL As New Project1.edu.bellanex.calveto.pmacs.load_service()
+		Dim LoadLC As Project1.edu.bellanex.calveto.pmacs.loadUpdateType
+
+		If Not NumberEntered(LoadILimit400(index).Text, "Invalid Current Limit") OrElse Not NumberEntered(LoadILimit48(index).Text, "Invalid Current Limit") Then
+			Exit Sub
+		End If
+
+		LoadLC = New Project1.edu.bellanex.calveto.pmacs.loadUpdateType
+		LoadLC.state = IIf(LoadSwitchClose_400(index).Checked, 1, 0)
+		LoadLC.current_limit = CInt(CDbl(LoadILimit400(index).Text) * 1000)
+		ServiceL.setLoad("/1/external/" & CStr(index + 1) & "/v400", LoadLC)
+
+		LoadLC = New Project1.edu.bellanex.calveto.pmacs.loadUpdateType
+		LoadLC.state = IIf(LoadSwitchClose_48(index).Checked, 1, 0)
+		LoadLC.current_limit = CInt(CDbl(LoadILimit48(index).Text) * 1000)
+		ServiceL.setLoad("/1/external/" & CStr(index + 1) & "/v48", LoadLC)
+
+		If LoadHigh(index).Checked Then
+			Loads(index).LoadPrior = 1
+		ElseIf LoadMedium(index).Checked Then
+			Loads(index).LoadPrior = 2
+		ElseIf LoadLow(index).Checked Then
+			Loads(index).LoadPrior = 3
+		End If
+
+		LoadConfig(index).Visible = False
+		activeFlag = False
+	End Sub
+
+	''' <summary>
+	''' Clearing activeFlag lets LoadData redraw the screen again.
+	''' </summary>
+	Private Sub LoadClose_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles LoadClose.Click
+		Dim index As Short = LoadClose.GetIndex(eventSender)
+
+		LoadConfig(index).Visible = False
+		activeFlag = False
+	End Sub
+
+	' A load's switch and deadface indicators open its panel as clicking the load does.
+	Private Sub Load_400Switch_DoubleClick(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Load_400Switch.Click, Load_400Switch.DoubleClick
+		Load_Renamed_DoubleClick(Load_Renamed(Load_400Switch.GetIndex(eventSender)), eventArgs)
+	End Sub
+
+	Private Sub Load_48Switch_DoubleClick(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Load_48Switch.Click, Load_48Switch.DoubleClick
+		Load_Renamed_DoubleClick(Load_Renamed(Load_48Switch.GetIndex(eventSender)), eventArgs)
+	End Sub
+
+	Private Sub Load_400Deadface_DoubleClick(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Load_400Deadface.Click, Load_400Deadface.DoubleClick
+		Load_Renamed_DoubleClick(Load_Renamed(Load_400Deadface.GetIndex(eventSender)), eventArgs)
+	End Sub
+
+	Private Sub Load_48Deadface_DoubleClick(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Load_48Deadface.Click, Load_48Deadface.DoubleClick
+		Load_Renamed_DoubleClick(Load_Renamed(Load_48Deadface.GetIndex(eventSender)), eventArgs)
+	End Sub
+
+	Private Sub mnuReload_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles mnuReload.Click
+		Dim Y As Integer
+		LoadData(Y)
+	End Sub
+
+	''' <summary>
+	''' "Disconnect all loads": every external load off, with a limit of 1 A.
+	''' </summary>
+	Private Sub mnuDefault_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles mnuDefault.Click
+		Dim Y As Integer
+		DefaultData(Y)
+	End Sub
+
+	Private Sub GFSet400Send_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles GFSet400Send.Click
+		If SetGFSetpoints("400V", GF400HighSetpoint.Text, GF400LowSetPoint.Text) Then
+			GFSet400Close_Click(eventSender, eventArgs)
+		End If
+	End Sub
+
+	Private Sub GFSet400Close_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles GFSet400Close.Click
+		GFSetpoint400.Visible = False
+		activeFlag = False
+	End Sub
+
+	Private Sub GFSet48Send_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles GFSet48Send.Click
+		If SetGFSetpoints("48V", GF48HighSetpoint.Text, GF48LowSetPoint.Text) Then
+			GFSet48Close_Click(eventSender, eventArgs)
+		End If
+	End Sub
+
+	Private Sub GFSet48Close_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles GFSet48Close.Click
+		GFSetpoint48.Visible = False
+		activeFlag = False
+	End Sub
+
 End Class

@@ -117,4 +117,26 @@ Friend Class PMACSgroundfault
     Private Sub GFIsolate_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles GFIsolate.Click
         GroundFault.GFIsolation()
     End Sub
+
+    Private Sub GFSet400Send_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles GFSet400Send.Click
+        If SetGFSetpoints("400V", GF400HighSetpoint.Text, GF400LowSetPoint.Text) Then
+            GFSet400Close_Click(sender, e)
+        End If
+    End Sub
+
+    Private Sub GFSet400Close_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles GFSet400Close.Click
+        GFSetpoint400.Visible = False
+        activeFlag = False
+    End Sub
+
+    Private Sub GFSet48Send_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles GFSet48Send.Click
+        If SetGFSetpoints("48V", GF48HighSetpoint.Text, GF48LowSetPoint.Text) Then
+            GFSet48Close_Click(sender, e)
+        End If
+    End Sub
+
+    Private Sub GFSet48Close_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles GFSet48Close.Click
+        GFSetpoint48.Visible = False
+        activeFlag = False
+    End Sub
 End Class

@@ -222,4 +222,72 @@ Partial Friend Class PMACSintload
     Private Sub MenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuIntLoad12.Click
 
     End Sub
+
+    ''' <summary>
+    ''' Sends the load's panel to the service and closes it; an invalid limit keeps it open.
+    ''' </summary>
+    Private Sub IntLoad48Send_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles IntLoad48Send.Click
+        Dim Index As Short = IntLoad48Send.GetIndex(eventSender)
+
+        If SendIntLoad(Index + 10, IntLoad48SwitchClose(Index).Checked, Int48ILimit(Index).Text) Then
+            IntLoad48Config(Index).Visible = False
+            activeFlag = False
+        End If
+    End Sub
+
+    Private Sub IntLoad48Close_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles IntLoad48Close.Click
+        IntLoad48Config(IntLoad48Close.GetIndex(eventSender)).Visible = False
+        activeFlag = False
+    End Sub
+
+    Private Sub Switch48_DoubleClick(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Switch48.Click, Switch48.DoubleClick
+        IntLoad48_DoubleClick(IntLoad48(Switch48.GetIndex(eventSender)), eventArgs)
+    End Sub
+
+    ''' <summary>
+    ''' Sends the load's panel to the service and closes it; an invalid limit keeps it open.
+    ''' </summary>
+    Private Sub IntLoad12Send_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles IntLoad12Send.Click
+        Dim Index As Short = IntLoad12Send.GetIndex(eventSender)
+
+        If SendIntLoad(Index + 3, IntLoad12SwitchClose(Index).Checked, Int12ILimit(Index).Text) Then
+            IntLoad12Config(Index).Visible = False
+            activeFlag = False
+        End If
+    End Sub
+
+    Private Sub IntLoad12Close_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles IntLoad12Close.Click
+        IntLoad12Config(IntLoad12Close.GetIndex(eventSender)).Visible = False
+        activeFlag = False
+    End Sub
+
+    Private Sub Switch12_DoubleClick(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Switch12.Click, Switch12.DoubleClick
+        IntLoad12_DoubleClick(IntLoad12(Switch12.GetIndex(eventSender)), eventArgs)
+    End Sub
+
+    ''' <summary>
+    ''' Sends the load's panel to the service and closes it; an invalid limit keeps it open.
+    ''' </summary>
+    Private Sub IntLoad5Send_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles IntLoad5Send.Click
+        Dim Index As Short = IntLoad5Send.GetIndex(eventSender)
+
+        If SendIntLoad(Index + 1, IntLoad5SwitchClose(Index).Checked, Int5ILimit(Index).Text) Then
+            IntLoad5Config(Index).Visible = False
+            activeFlag = False
+        End If
+    End Sub
+
+    Private Sub IntLoad5Close_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles IntLoad5Close.Click
+        IntLoad5Config(IntLoad5Close.GetIndex(eventSender)).Visible = False
+        activeFlag = False
+    End Sub
+
+    Private Sub Switch5_DoubleClick(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Switch5.Click, Switch5.DoubleClick
+        IntLoad5_DoubleClick(IntLoad5(Switch5.GetIndex(eventSender)), eventArgs)
+    End Sub
+
+    Private Sub mnuExit_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles mnuExit.Click
+        Me.Close()
+    End Sub
+
 End Class

@@ -85,4 +85,43 @@ Partial Friend Class PMACSshore
         End Set
     End Property
 #End Region 
+
+    ''' <summary>
+    ''' Switches the shore power supply on or off as chosen and shows its new state.
+    ''' </summary>
+    Private Sub ShoreOnOffConfirm_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles ShoreOnOffConfirm.Click
+        Dim ServiceL As New Project1.edu.bellanex.calveto.pmacs.load_service()
+        Dim state As Integer = IIf(ShoreTurnOn.Checked, 1, 0)
+
+        ServiceL.setSPSState(state)
+        Variables.Shore.ShoreState = state
+        ShoreInitialize(Variables.Shore)
+        Frame1.Visible = False
+    End Sub
+
+    Private Sub ShoreOnOffCancel_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles ShoreOnOffCancel.Click
+        Frame1.Visible = False
+    End Sub
+
+    ''' <summary>
+    ''' Sends the voltage (V) and current (A, which the service counts in thousandths) limits. An
+    ''' entry that is not a number sends nothing.
+    ''' </summary>
+    Private Sub ShoreSetLimitConfirm_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles ShoreSetLimitConfirm.Click
+        Dim ServiceL As New Project1.edu.bellanex.calveto.pmacs.load_service()
+
+        If Not NumberEntered(ShoreVLimit.Text, "Invalid Shore Limit") OrElse Not NumberEntered(ShoreILimit.Text, "Invalid Shore Limit") Then
+            Exit Sub
+        End If
+        Variables.Shore.ShoreVoltageLimit = CDbl(ShoreVLimit.Text)
+        Variables.Shore.ShoreCurrentLimit = CDbl(ShoreILimit.Text)
+        ServiceL.setSPSVoltage(CInt(Variables.Shore.ShoreVoltageLimit))
+        ServiceL.setSPSCurrent(CInt(Variables.Shore.ShoreCurrentLimit * 1000))
+        Frame2.Visible = False
+    End Sub
+
+    Private Sub ShoreSetLimitCancel_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles ShoreSetLimitCancel.Click
+        Frame2.Visible = False
+    End Sub
+
 End Class

@@ -58,3 +58,53 @@ Public Class GroundFaultTests
     End Sub
 
 End Class
+
+Public Class GroundFaultSetPointTests
+
+    Public Sub New()
+        Node.StartProgram()
+        Node.StartServer("--fault", "v400=800")
+        Node.Run(Sub() PMACSmain.DefInstance.mnuGF.PerformClick())
+    End Sub
+
+    <Fact>
+    Public Sub ANewSetPointChangesWhetherTheNextMeasurementFlagsAFault()
+        Node.Run(Sub()
+                     Dim screen As PMACSgroundfault = PMACSgroundfault.DefInstance
+                     GroundFault.ThreadVersionGFDetection("v400")
+                     Assert.False(Variables.GF400V)
+
+                     screen.Set400V.PerformClick()
+                     screen.GF400HighSetpoint.Text = "500"
+                     screen.GF400LowSetPoint.Text = "700"
+                     screen.GFSet400Send.PerformClick()
+                     Assert.False(screen.GFSetpoint400.Visible)
+                     Assert.False(Variables.activeFlag)
+                     Assert.Equal(500.0, Variables.Science.GF400HighSetpoint)
+                     Assert.Equal("500 uA", screen.GFHigh400V.Text)
+                     Assert.Equal("700", Variables.frm.GF400LowSetPoint.Text)
+                     GroundFault.ThreadVersionGFDetection("v400")
+                     Assert.True(Variables.GF400V)
+                     screen.GFRestart.PerformClick()
+                 End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub ASetPointThatIsNotANumberIsRefusedAndCloseHidesThePanel()
+        Node.Run(Sub()
+                     Dim screen As PMACSextload = PMACSextload.DefInstance
+                     screen.Show()
+                     Dim before As Double = Variables.Science.GF48LowSetpoint
+                     screen.GFSet48.PerformClick()
+                     Assert.True(Variables.activeFlag)
+                     screen.GF48LowSetPoint.Text = "low"
+                     Assert.Equal({"Invalid Set Point"}, Node.MessageBoxes(Sub() screen.GFSet48Send.PerformClick()))
+                     Assert.Equal(before, Variables.Science.GF48LowSetpoint)
+                     Assert.True(screen.GFSetpoint48.Visible)
+                     screen.GFSet48Close.PerformClick()
+                     Assert.False(screen.GFSetpoint48.Visible)
+                     Assert.False(Variables.activeFlag)
+                 End Sub)
+    End Sub
+
+End Class
