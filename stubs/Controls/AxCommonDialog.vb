@@ -14,7 +14,6 @@ Namespace AxMSComDlg
         Public Property OcxState As AxHost.State
         Public Property DialogTitle As String = ""
         Public Property Filter As String = ""
-        Public Property FileName As String = ""
 
         Public Sub New()
             ' The dialog control has no face of its own on the form.
@@ -25,7 +24,7 @@ Namespace AxMSComDlg
             Using dialog As New OpenFileDialog()
                 dialog.Title = DialogTitle
                 dialog.Filter = Filter
-                If dialog.ShowDialog() = DialogResult.OK Then FileName = dialog.FileName
+                dialog.ShowDialog()
             End Using
         End Sub
 

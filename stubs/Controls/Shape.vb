@@ -33,7 +33,6 @@ Namespace VBTrain.GraphicalObjects
         Private lineColor As Color = Color.Black
         Private lineWidth As Integer = 1
         Private dashStyle As DashStyle = DashStyle.Solid
-        Private frameStyle As BorderStyle = BorderStyle.None
         Private isFilled As Boolean
         Private fillFrom As Color = Color.Empty
         Private fillTo As Color = Color.Empty
@@ -88,16 +87,6 @@ Namespace VBTrain.GraphicalObjects
             End Get
             Set(ByVal value As DashStyle)
                 dashStyle = value
-                Invalidate()
-            End Set
-        End Property
-
-        Public Property BorderStyle As BorderStyle
-            Get
-                Return frameStyle
-            End Get
-            Set(ByVal value As BorderStyle)
-                frameStyle = value
                 Invalidate()
             End Set
         End Property
@@ -163,7 +152,6 @@ Namespace VBTrain.GraphicalObjects
                         g.DrawEllipse(pen, box)
                 End Select
             End Using
-            If frameStyle <> BorderStyle.None Then ControlPaint.DrawBorder(g, ClientRectangle, Color.Black, ButtonBorderStyle.Solid)
         End Sub
 
         ' A filled shape shades from FillColor1 at the top to FillColor2 at the bottom.
