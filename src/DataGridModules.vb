@@ -790,6 +790,11 @@ Module DataGridModules
     ''' </summary>
     Public Sub ClearDataGrid()
 
+        ' Each grid is scrolled back to its first row while its rows still exist: the grid keeps
+        ' its scroll position through the clear, and the next added row would scroll from there.
+        PMACSmain.DefInstance.DataGrid1.marsDataGridCurrentRow = 0
+        PMACSmain.DefInstance.DataGrid2.marsDataGridCurrentRow = 0
+
         'clear shore station datagrid
         Variables.TableShoreData.Rows.Clear()
         CType(PMACSmain.DefInstance.DataGrid1, DataGrid).SetDataBinding(Variables.DatasetForShoreData, "ShoreDataTableToBind")

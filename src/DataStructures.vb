@@ -113,9 +113,9 @@ Module DataStructures
     Public Structure MVConverter
         Dim ConverterName As String
         Dim ConverterStatus As Short
-        Dim ConverterVoltage As Integer
-        Dim ConverterCurrent As Integer
-        Dim ConverterCurrent_diff As Integer
+        Dim ConverterVoltage As Double
+        Dim ConverterCurrent As Double
+        Dim ConverterCurrent_diff As Double
         ''' <summary>
         ''' The array is Nothing until allocated, and copying the structure copies only the
         ''' reference, so both copies share the same stages.

@@ -49,6 +49,13 @@ Module GroundFault
                 Exit While
             End If
 
+            ' A fault or a test stops the periodic check; until Restart turns it back on, no bus
+            ' is measured.
+            If Not PMACSstartup.DefInstance.TimerCheckGfNoWait.Enabled Then
+                System.Threading.Thread.Sleep(1000)
+                Continue While
+            End If
+
             OnUiThread(Sub()
                            PMACSmain.DefInstance.LabelDebugThreads.Text = "busStrGF=" & busStringForGroundFaultMeasure
                            PMACSgroundfault.DefInstance.LabelDebugThreads.Text = "busStrGF=" & busStringForGroundFaultMeasure
@@ -151,6 +158,8 @@ Module GroundFault
         mostRecentGFCurrent = current
 
         OnUiThread(Sub()
+                       ' A measurement that was under way when the check stopped shows nothing.
+                       If bus <> "test" And Not PMACSstartup.DefInstance.TimerCheckGfNoWait.Enabled Then Return
                        gf.GFCurrent.Text = CStr(current) & " uA"
                        If faulted Then
                            gf.GFDetect.Text = "Ground Fault Detected on " & busName

@@ -46,6 +46,9 @@ Partial Friend Class PMACSalarm
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        ' A log shown modal ends its dialog through its result, which enables again the windows
+        ' that the dialog disabled; a log shown modeless ignores it.
+        DialogResult = System.Windows.Forms.DialogResult.Cancel
         ' Hiding instead of closing keeps the form undisposed, so DefInstance keeps returning this
         ' same instance.
         DefInstance.Visible = False

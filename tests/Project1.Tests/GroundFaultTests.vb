@@ -24,11 +24,40 @@ Public Class GroundFaultTests
 
                      ' Isolating switches the bus's loads off, which clears the fault.
                      screen.GFIsolate.PerformClick()
+                     screen.GFRestart.PerformClick()
                      GroundFault.ThreadVersionGFDetection("v48")
                      Assert.False(Variables.GF48V)
                      Assert.Equal("No Ground Fault Detected", screen.GFDetect.Text)
-                     screen.GFRestart.PerformClick()
                  End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub AFaultOrATestStaysOnScreenWhileTheWorkerGoesOnUntilRestart()
+        Node.StartServer("--fault", "v48=2500")
+        For Each bus As String In {"v48", "test"}
+            Node.Run(Sub()
+                         If bus = "test" Then
+                             PMACSgroundfault.DefInstance.GFTesting.PerformClick()
+                         Else
+                             GroundFault.ThreadVersionGFDetection(bus)
+                         End If
+                         ' The rotation has moved on to a bus with no fault.
+                         Variables.busStringForGroundFaultMeasure = "v400"
+                     End Sub)
+            Dim shown As String = "Ground Fault Detected on " & If(bus = "test", "Test", "48V")
+            Node.Run(Sub() Assert.Equal(shown, PMACSgroundfault.DefInstance.GFDetect.Text))
+            Variables.wantAbortGfCheckThread = False
+            Dim worker As New Threading.Thread(AddressOf GroundFault.CheckGfWorkerThread)
+            worker.Start()
+            Threading.Thread.Sleep(2500)
+            Variables.wantAbortGfCheckThread = True
+            worker.Join()
+            Node.Run(Sub()
+                         Assert.Equal(shown, PMACSgroundfault.DefInstance.GFDetect.Text)
+                         Assert.True(PMACSgroundfault.DefInstance.GFRestart.Visible)
+                         PMACSgroundfault.DefInstance.GFRestart.PerformClick()
+                     End Sub)
+        Next
     End Sub
 
     <Fact>

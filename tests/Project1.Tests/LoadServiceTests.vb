@@ -31,6 +31,16 @@ Public Class LoadServiceTests
     End Sub
 
     <Fact>
+    Public Sub APollShowsTheConvertersReadingsWithTheirDecimals()
+        Node.Run(Sub()
+                     Node.Poll()
+                     ' The stand-in's converter reads 9,996,220 mV and 63 mA.
+                     Assert.Equal("9996.2 V", PMACSextload.DefInstance.SciVoltMV.Text)
+                     Assert.Equal("0.06 A", PMACSmvconverterA.DefInstance.MVConverterAInputIDisplay.Text)
+                 End Sub)
+    End Sub
+
+    <Fact>
     Public Sub ALoadSwitchedOnTheServiceShowsInTheNextPollAndTheLog()
         Node.Run(Sub()
                      Node.Poll()
@@ -61,6 +71,26 @@ Public Class LoadServiceTests
                                       End Sub)
         Assert.False(worker.IsAlive)
         Assert.Contains("Error Getting Data", boxes)
+    End Sub
+
+    <Fact>
+    Public Sub AfterClearDataGridTheWorkersNextPollRefillsBothGrids()
+        Dim worker As New Thread(AddressOf Initialization.LoadDataWorkerThread)
+        Dim boxes = Node.MessageBoxes(Sub()
+                                          ' Enough rows that both grids have scrolled down.
+                                          For i As Integer = 1 To 40
+                                              DataGridModules.LoadGrid("", "", "")
+                                          Next
+                                          PMACSmain.DefInstance.mnuClear.PerformClick()
+                                          Assert.Equal(0, Variables.TableScienceData.Rows.Count)
+                                          Variables.wantAbortLoadDataThread = False
+                                          worker.Start()
+                                          Pump(Function() Variables.TableShoreData.Rows.Count > 0, 5000)
+                                          Variables.wantAbortLoadDataThread = True
+                                          Pump(Function() Not worker.IsAlive, 10000)
+                                      End Sub)
+        Assert.Empty(boxes)
+        Assert.NotEqual(0, Variables.TableScienceData.Rows.Count)
     End Sub
 
     Private Sub Pump(ByVal done As Func(Of Boolean), ByVal milliseconds As Integer)

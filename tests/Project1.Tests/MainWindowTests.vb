@@ -39,4 +39,15 @@ Public Class MainWindowTests
                  End Sub)
     End Sub
 
+    <Fact>
+    Public Sub OperationsLogCloseEnablesTheWindowThatOpenedIt()
+        Node.Run(Sub()
+                     Dim main As PMACSmain = PMACSmain.DefInstance
+                     main.BeginInvoke(New MethodInvoker(Sub() Variables.frm1.Button1.PerformClick()))
+                     main.mnuAlarm.PerformClick()
+                     Assert.False(Variables.frm1.Visible)
+                     Assert.True(main.Enabled)
+                 End Sub)
+    End Sub
+
 End Class
