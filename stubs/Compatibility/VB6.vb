@@ -11,7 +11,7 @@ Namespace Microsoft.VisualBasic.Compatibility.VB6
     ''' A VB6 control array: elements are registered with SetIndex and found with GetIndex; a Click
     ''' or DoubleClick on any element is raised by the array with that element as sender.
     ''' </summary>
-    Public MustInherit Class BaseControlArray
+    Public MustInherit Class BaseControlArray(Of T As Control)
         Inherits Component
         Implements ISupportInitialize
 
@@ -36,9 +36,11 @@ Namespace Microsoft.VisualBasic.Compatibility.VB6
             Return elements.Keys(position)
         End Function
 
-        Protected Function GetElement(ByVal index As Short) As Control
-            Return elements(index)
-        End Function
+        Default Public ReadOnly Property Item(ByVal index As Short) As T
+            Get
+                Return CType(elements(index), T)
+            End Get
+        End Property
 
         Private Sub OnElementClick(ByVal sender As Object, ByVal e As EventArgs)
             RaiseEvent Click(sender, e)
@@ -58,75 +60,45 @@ Namespace Microsoft.VisualBasic.Compatibility.VB6
     End Class
 
     Public Class ButtonArray
-        Inherits BaseControlArray
+        Inherits BaseControlArray(Of Button)
         Public Sub New(ByVal container As IContainer)
             MyBase.New(container)
         End Sub
-        Default Public ReadOnly Property Item(ByVal index As Short) As Button
-            Get
-                Return CType(GetElement(index), Button)
-            End Get
-        End Property
     End Class
 
     Public Class LabelArray
-        Inherits BaseControlArray
+        Inherits BaseControlArray(Of Label)
         Public Sub New(ByVal container As IContainer)
             MyBase.New(container)
         End Sub
-        Default Public ReadOnly Property Item(ByVal index As Short) As Label
-            Get
-                Return CType(GetElement(index), Label)
-            End Get
-        End Property
     End Class
 
     Public Class TextBoxArray
-        Inherits BaseControlArray
+        Inherits BaseControlArray(Of TextBox)
         Public Sub New(ByVal container As IContainer)
             MyBase.New(container)
         End Sub
-        Default Public ReadOnly Property Item(ByVal index As Short) As TextBox
-            Get
-                Return CType(GetElement(index), TextBox)
-            End Get
-        End Property
     End Class
 
     Public Class RadioButtonArray
-        Inherits BaseControlArray
+        Inherits BaseControlArray(Of RadioButton)
         Public Sub New(ByVal container As IContainer)
             MyBase.New(container)
         End Sub
-        Default Public ReadOnly Property Item(ByVal index As Short) As RadioButton
-            Get
-                Return CType(GetElement(index), RadioButton)
-            End Get
-        End Property
     End Class
 
     Public Class PanelArray
-        Inherits BaseControlArray
+        Inherits BaseControlArray(Of Panel)
         Public Sub New(ByVal container As IContainer)
             MyBase.New(container)
         End Sub
-        Default Public ReadOnly Property Item(ByVal index As Short) As Panel
-            Get
-                Return CType(GetElement(index), Panel)
-            End Get
-        End Property
     End Class
 
     Public Class GroupBoxArray
-        Inherits BaseControlArray
+        Inherits BaseControlArray(Of GroupBox)
         Public Sub New(ByVal container As IContainer)
             MyBase.New(container)
         End Sub
-        Default Public ReadOnly Property Item(ByVal index As Short) As GroupBox
-            Get
-                Return CType(GetElement(index), GroupBox)
-            End Get
-        End Property
     End Class
 
     ''' <summary>
