@@ -76,6 +76,7 @@ Module EMS
         Dim x1 As String
         Dim counter As Integer = 0
 
+        Try
         If X = 1 Then
 
             '***************************************
@@ -131,9 +132,11 @@ Module EMS
             SNSize = counter - 4
         End If
 
-        ' File number 1 is also used by ShowData. Opening it while it is still open raises an
-        ' error, so these calls must not overlap.
-        FileClose(1)
+        Finally
+            ' File number 1 is also used by ShowData. Opening it while it is still open raises an
+            ' error, so these calls must not overlap.
+            FileClose(1)
+        End Try
         Exit Function
 
     End Function

@@ -23,6 +23,20 @@ Public Class StartupTests
     End Sub
 
     <Fact>
+    Public Sub AnIncompleteRecordStopsTheReadAndLeavesTheFileFreeForTheNext()
+        Dim data As String = Path.Combine(Node.DataFolder, "ShoreData.txt")
+        Dim whole As String = File.ReadAllText(data)
+        Try
+            File.WriteAllText(data, whole & """03/29/2005"",""12:00:00""" & vbCrLf)
+            Node.Run(Sub() Assert.ThrowsAny(Of Exception)(Function() EMS.SaveData(1)))
+        Finally
+            File.WriteAllText(data, whole)
+        End Try
+        Node.Run(Sub() EMS.SaveData(1))
+        Assert.Equal(11, Variables.SSSize)
+    End Sub
+
+    <Fact>
     Public Sub ClosingTheWindowStopsBothWorkersAfterTheyPolled()
         Assert.True(Node.WorkersRanBeforeClose)
         Assert.True(Variables.wantAbortGfCheckThread)
