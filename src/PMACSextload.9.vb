@@ -143,14 +143,15 @@ Partial Friend Class PMACSextload
 		Else
 			PMACSalarm.DefInstance.MdiParent = Nothing
 			frm1.MdiParent = Nothing
-			'always show alarm properties modal for now, until all forms use same style and modal documents
-			frm1.ShowDialog(Me)
 			
 			frm1.Top = 1
 			frm1.Width = 1280
 			frm1.Height = 1023
 			frm1.WindowState = System.Windows.Forms.FormWindowState.Normal
+			frm1.StartPosition = System.Windows.Forms.FormStartPosition.Manual
 			frm1.Left = 500
+			'always show alarm properties modal for now, until all forms use same style and modal documents
+			frm1.ShowDialog(Me)
 			
 			PMACSalarm.DefInstance.Top = 1
 			PMACSalarm.DefInstance.Width = 1280
