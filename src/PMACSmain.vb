@@ -473,14 +473,15 @@ Partial Friend Class PMACSmain
             frm.ShowDialog(Me)
         Else
             PMACSextload.DefInstance.MdiParent = Nothing
-            frm.ShowDialog(Me)
             ' The companion form goes to x = 500 and the default instance goes to x = 1281. Both
             ' are 1280 wide, so they overlap unless the desktop is wider than 2560.
             frm.Top = 1
             frm.Width = 1280
             frm.Height = 1023
             frm.WindowState = FormWindowState.Normal
+            frm.StartPosition = FormStartPosition.Manual
             frm.Left = 500
+            frm.ShowDialog(Me)
 
             PMACSextload.DefInstance.Top = 1
             PMACSextload.DefInstance.Width = 1280
