@@ -50,7 +50,7 @@ Module DataGridModules
         ' and let it displays the table that
         ' we added to the dataset
 
-        CType(PMACSmain.DefInstance.DataGrid1, DataGrid).SetDataBinding(Variables.DatasetForShoreData, "ShoreDataTableToBind")
+        PMACSmain.DefInstance.DataGrid1.SetDataBinding(Variables.DatasetForShoreData, "ShoreDataTableToBind")
 
         Dim tablestyleSTATION As New DataGridTableStyle
 
@@ -62,15 +62,15 @@ Module DataGridModules
         ' The grid fills a newly added style's column styles from the bound table's columns. That
         ' is why the binding comes first: the width lines below index GridColumnStyles 0 to 3 and
         ' need those four columns to exist.
-        CType(PMACSmain.DefInstance.DataGrid1, DataGrid).TableStyles.Add(tablestyleSTATION)
+        PMACSmain.DefInstance.DataGrid1.TableStyles.Add(tablestyleSTATION)
 
-        CType(PMACSmain.DefInstance.DataGrid1, DataGrid).TableStyles(0).RowHeadersVisible = False
+        PMACSmain.DefInstance.DataGrid1.TableStyles(0).RowHeadersVisible = False
         ' These widths (220, 90, 90, 90) are repeated in the shore header grid and must change
         ' with it.
-        CType(PMACSmain.DefInstance.DataGrid1, DataGrid).TableStyles(0).GridColumnStyles(0).Width = 220
-        CType(PMACSmain.DefInstance.DataGrid1, DataGrid).TableStyles(0).GridColumnStyles(1).Width = 90
-        CType(PMACSmain.DefInstance.DataGrid1, DataGrid).TableStyles(0).GridColumnStyles(2).Width = 90
-        CType(PMACSmain.DefInstance.DataGrid1, DataGrid).TableStyles(0).GridColumnStyles(3).Width = 90
+        PMACSmain.DefInstance.DataGrid1.TableStyles(0).GridColumnStyles(0).Width = 220
+        PMACSmain.DefInstance.DataGrid1.TableStyles(0).GridColumnStyles(1).Width = 90
+        PMACSmain.DefInstance.DataGrid1.TableStyles(0).GridColumnStyles(2).Width = 90
+        PMACSmain.DefInstance.DataGrid1.TableStyles(0).GridColumnStyles(3).Width = 90
 
 
         ' === INITIALIZE SCIENCE DATAGRID ===
@@ -105,21 +105,21 @@ Module DataGridModules
         ' and let it displays the table that
         ' we added to the dataset
 
-        CType(PMACSmain.DefInstance.DataGrid2, DataGrid).SetDataBinding(Variables.DatasetForScienceData, "ScienceDataTableToBind")
+        PMACSmain.DefInstance.DataGrid2.SetDataBinding(Variables.DatasetForScienceData, "ScienceDataTableToBind")
 
         Dim tablestyleNODE As New DataGridTableStyle
 
         tablestyleNODE.MappingName = Variables.DatasetForScienceData.Tables(0).ToString
 
-        CType(PMACSmain.DefInstance.DataGrid2, DataGrid).TableStyles.Add(tablestyleNODE)
+        PMACSmain.DefInstance.DataGrid2.TableStyles.Add(tablestyleNODE)
 
-        CType(PMACSmain.DefInstance.DataGrid2, DataGrid).TableStyles(0).RowHeadersVisible = False
+        PMACSmain.DefInstance.DataGrid2.TableStyles(0).RowHeadersVisible = False
 
         ' These widths (200, 100, 90, 90) must match the science header grid.
-        CType(PMACSmain.DefInstance.DataGrid2, DataGrid).TableStyles(0).GridColumnStyles(0).Width = 200
-        CType(PMACSmain.DefInstance.DataGrid2, DataGrid).TableStyles(0).GridColumnStyles(1).Width = 100
-        CType(PMACSmain.DefInstance.DataGrid2, DataGrid).TableStyles(0).GridColumnStyles(2).Width = 90
-        CType(PMACSmain.DefInstance.DataGrid2, DataGrid).TableStyles(0).GridColumnStyles(3).Width = 90
+        PMACSmain.DefInstance.DataGrid2.TableStyles(0).GridColumnStyles(0).Width = 200
+        PMACSmain.DefInstance.DataGrid2.TableStyles(0).GridColumnStyles(1).Width = 100
+        PMACSmain.DefInstance.DataGrid2.TableStyles(0).GridColumnStyles(2).Width = 90
+        PMACSmain.DefInstance.DataGrid2.TableStyles(0).GridColumnStyles(3).Width = 90
 
         ' === SET "CHECKED" DURING STARTUP
         ' THIS MUST BE COMMENTED OUT FOR FPGRID Project1
@@ -397,7 +397,7 @@ Module DataGridModules
         If (Variables.DatasetForShoreData.DataSetName Is "NewDataSet") Then Variables.DatasetForShoreDataDum = New DataSet()
 
         ' The grid is bound again to the same dataset and table after each added row.
-        CType(PMACSmain.DefInstance.DataGrid1, DataGrid).SetDataBinding(Variables.DatasetForShoreData, "ShoreDataTableToBind")
+        PMACSmain.DefInstance.DataGrid1.SetDataBinding(Variables.DatasetForShoreData, "ShoreDataTableToBind")
 
         ' Scrolling happens only while the follow box is ticked. An operator who unticks it keeps
         ' the view in place as rows arrive.
@@ -426,7 +426,7 @@ Module DataGridModules
 
         If (Variables.DatasetForScienceData.DataSetName Is "NewDataSet") Then Variables.DatasetForScienceDataDum = New DataSet()
 
-        CType(PMACSmain.DefInstance.DataGrid2, DataGrid).SetDataBinding(Variables.DatasetForScienceData, "ScienceDataTableToBind")
+        PMACSmain.DefInstance.DataGrid2.SetDataBinding(Variables.DatasetForScienceData, "ScienceDataTableToBind")
 
         ' The science grid follows the newest row only when its box is ticked and
         ' Variables.activeFlag is False.
@@ -492,26 +492,26 @@ Module DataGridModules
         ' and let it displays the table that
         ' we added to the dataset
 
-        CType(PMACSmain.DefInstance.StateEstimationDataGrid, DataGrid).SetDataBinding(Variables.DatasetForSEData, "SEDataTableToBind")
+        PMACSmain.DefInstance.StateEstimationDataGrid.SetDataBinding(Variables.DatasetForSEData, "SEDataTableToBind")
 
         Dim tablestyleSE As New DataGridTableStyle
 
         tablestyleSE.MappingName = Variables.DatasetForSEData.Tables(0).ToString
 
-        CType(PMACSmain.DefInstance.StateEstimationDataGrid, DataGrid).TableStyles.Add(tablestyleSE)
+        PMACSmain.DefInstance.StateEstimationDataGrid.TableStyles.Add(tablestyleSE)
 
-        CType(PMACSmain.DefInstance.StateEstimationDataGrid, DataGrid).TableStyles(0).RowHeadersVisible = False
+        PMACSmain.DefInstance.StateEstimationDataGrid.TableStyles(0).RowHeadersVisible = False
 
         ' These widths (220, 120, 120, 140, 140, 120, 140, 140) are repeated in the
         ' state-estimation header grid and must change with it.
-        CType(PMACSmain.DefInstance.StateEstimationDataGrid, DataGrid).TableStyles(0).GridColumnStyles(0).Width = 220
-        CType(PMACSmain.DefInstance.StateEstimationDataGrid, DataGrid).TableStyles(0).GridColumnStyles(1).Width = 120
-        CType(PMACSmain.DefInstance.StateEstimationDataGrid, DataGrid).TableStyles(0).GridColumnStyles(2).Width = 120
-        CType(PMACSmain.DefInstance.StateEstimationDataGrid, DataGrid).TableStyles(0).GridColumnStyles(3).Width = 140
-        CType(PMACSmain.DefInstance.StateEstimationDataGrid, DataGrid).TableStyles(0).GridColumnStyles(4).Width = 140
-        CType(PMACSmain.DefInstance.StateEstimationDataGrid, DataGrid).TableStyles(0).GridColumnStyles(5).Width = 120
-        CType(PMACSmain.DefInstance.StateEstimationDataGrid, DataGrid).TableStyles(0).GridColumnStyles(6).Width = 140
-        CType(PMACSmain.DefInstance.StateEstimationDataGrid, DataGrid).TableStyles(0).GridColumnStyles(7).Width = 140
+        PMACSmain.DefInstance.StateEstimationDataGrid.TableStyles(0).GridColumnStyles(0).Width = 220
+        PMACSmain.DefInstance.StateEstimationDataGrid.TableStyles(0).GridColumnStyles(1).Width = 120
+        PMACSmain.DefInstance.StateEstimationDataGrid.TableStyles(0).GridColumnStyles(2).Width = 120
+        PMACSmain.DefInstance.StateEstimationDataGrid.TableStyles(0).GridColumnStyles(3).Width = 140
+        PMACSmain.DefInstance.StateEstimationDataGrid.TableStyles(0).GridColumnStyles(4).Width = 140
+        PMACSmain.DefInstance.StateEstimationDataGrid.TableStyles(0).GridColumnStyles(5).Width = 120
+        PMACSmain.DefInstance.StateEstimationDataGrid.TableStyles(0).GridColumnStyles(6).Width = 140
+        PMACSmain.DefInstance.StateEstimationDataGrid.TableStyles(0).GridColumnStyles(7).Width = 140
 
         ' === SET "CHECKED" DURING STARTUP
         ' MUST COMMENT THIS OUT FOR FPGRID
@@ -776,7 +776,7 @@ Module DataGridModules
 
         If (Variables.DatasetForSEData.DataSetName Is "NewDataSet") Then Variables.DatasetForSEDataDum = New DataSet()
 
-        CType(PMACSmain.DefInstance.StateEstimationDataGrid, DataGrid).SetDataBinding(Variables.DatasetForSEData, "SEDataTableToBind")
+        PMACSmain.DefInstance.StateEstimationDataGrid.SetDataBinding(Variables.DatasetForSEData, "SEDataTableToBind")
 
         If PMACSmain.DefInstance.CheckBoxAutoBottom2.Checked Then
             PMACSmain.DefInstance.StateEstimationDataGrid.marsDataGridCurrentRow = 999999
@@ -797,11 +797,11 @@ Module DataGridModules
 
         'clear shore station datagrid
         Variables.TableShoreData.Rows.Clear()
-        CType(PMACSmain.DefInstance.DataGrid1, DataGrid).SetDataBinding(Variables.DatasetForShoreData, "ShoreDataTableToBind")
+        PMACSmain.DefInstance.DataGrid1.SetDataBinding(Variables.DatasetForShoreData, "ShoreDataTableToBind")
 
         'clear science node datagrid
         Variables.TableScienceData.Rows.Clear()
-        CType(PMACSmain.DefInstance.DataGrid2, DataGrid).SetDataBinding(Variables.DatasetForScienceData, "ScienceDataTableToBind")
+        PMACSmain.DefInstance.DataGrid2.SetDataBinding(Variables.DatasetForScienceData, "ScienceDataTableToBind")
 
     End Sub
 
@@ -865,27 +865,27 @@ Module DataGridModules
         ' and let it displays the table that
         ' we added to the dataset
 
-        CType(PMACSalarm.DefInstance.AlarmGrid, DataGrid).SetDataBinding(Variables.DatasetForAlarmData, "AlarmDataTableToBind")
-        CType(frm1.AlarmGrid, DataGrid).SetDataBinding(Variables.DatasetForAlarmData, "AlarmDataTableToBind")
+        PMACSalarm.DefInstance.AlarmGrid.SetDataBinding(Variables.DatasetForAlarmData, "AlarmDataTableToBind")
+        frm1.AlarmGrid.SetDataBinding(Variables.DatasetForAlarmData, "AlarmDataTableToBind")
 
         ' Create Style Table for Alarm EVT Messages
         Dim tablestyleALARM As New DataGridTableStyle
 
         tablestyleALARM.MappingName = Variables.DatasetForAlarmData.Tables(0).ToString
 
-        CType(PMACSalarm.DefInstance.AlarmGrid, DataGrid).TableStyles.Add(tablestyleALARM)
+        PMACSalarm.DefInstance.AlarmGrid.TableStyles.Add(tablestyleALARM)
 
-        CType(PMACSalarm.DefInstance.AlarmGrid, DataGrid).TableStyles(0).RowHeadersVisible = False
+        PMACSalarm.DefInstance.AlarmGrid.TableStyles(0).RowHeadersVisible = False
 
-        CType(PMACSalarm.DefInstance.AlarmGrid, DataGrid).TableStyles(0).GridColumnStyles(0).Width = 200
-        CType(PMACSalarm.DefInstance.AlarmGrid, DataGrid).TableStyles(0).GridColumnStyles(1).Width = 100
-        CType(PMACSalarm.DefInstance.AlarmGrid, DataGrid).TableStyles(0).GridColumnStyles(2).Width = 160
-        CType(PMACSalarm.DefInstance.AlarmGrid, DataGrid).TableStyles(0).GridColumnStyles(3).Width = 160
-        CType(PMACSalarm.DefInstance.AlarmGrid, DataGrid).TableStyles(0).GridColumnStyles(4).Width = 110
-        CType(PMACSalarm.DefInstance.AlarmGrid, DataGrid).TableStyles(0).GridColumnStyles(5).Width = 110
-        CType(PMACSalarm.DefInstance.AlarmGrid, DataGrid).TableStyles(0).GridColumnStyles(6).Width = 100
-        CType(PMACSalarm.DefInstance.AlarmGrid, DataGrid).TableStyles(0).GridColumnStyles(7).Width = 100
-        CType(PMACSalarm.DefInstance.AlarmGrid, DataGrid).TableStyles(0).GridColumnStyles(8).Width = 170
+        PMACSalarm.DefInstance.AlarmGrid.TableStyles(0).GridColumnStyles(0).Width = 200
+        PMACSalarm.DefInstance.AlarmGrid.TableStyles(0).GridColumnStyles(1).Width = 100
+        PMACSalarm.DefInstance.AlarmGrid.TableStyles(0).GridColumnStyles(2).Width = 160
+        PMACSalarm.DefInstance.AlarmGrid.TableStyles(0).GridColumnStyles(3).Width = 160
+        PMACSalarm.DefInstance.AlarmGrid.TableStyles(0).GridColumnStyles(4).Width = 110
+        PMACSalarm.DefInstance.AlarmGrid.TableStyles(0).GridColumnStyles(5).Width = 110
+        PMACSalarm.DefInstance.AlarmGrid.TableStyles(0).GridColumnStyles(6).Width = 100
+        PMACSalarm.DefInstance.AlarmGrid.TableStyles(0).GridColumnStyles(7).Width = 100
+        PMACSalarm.DefInstance.AlarmGrid.TableStyles(0).GridColumnStyles(8).Width = 170
         ' ==================================================================================================================
 
         ' === SET "CHECKED" DURING STARTUP
@@ -899,19 +899,19 @@ Module DataGridModules
         ' PMACSalarm grid.
         tablestyleALARM2.MappingName = Variables.DatasetForAlarmData.Tables(0).ToString
 
-        CType(frm1.AlarmGrid, DataGrid).TableStyles.Add(tablestyleALARM2)
+        frm1.AlarmGrid.TableStyles.Add(tablestyleALARM2)
 
-        CType(frm1.AlarmGrid, DataGrid).TableStyles(0).RowHeadersVisible = False
+        frm1.AlarmGrid.TableStyles(0).RowHeadersVisible = False
 
-        CType(frm1.AlarmGrid, DataGrid).TableStyles(0).GridColumnStyles(0).Width = 200
-        CType(frm1.AlarmGrid, DataGrid).TableStyles(0).GridColumnStyles(1).Width = 100
-        CType(frm1.AlarmGrid, DataGrid).TableStyles(0).GridColumnStyles(2).Width = 160
-        CType(frm1.AlarmGrid, DataGrid).TableStyles(0).GridColumnStyles(3).Width = 160
-        CType(frm1.AlarmGrid, DataGrid).TableStyles(0).GridColumnStyles(4).Width = 110
-        CType(frm1.AlarmGrid, DataGrid).TableStyles(0).GridColumnStyles(5).Width = 110
-        CType(frm1.AlarmGrid, DataGrid).TableStyles(0).GridColumnStyles(6).Width = 100
-        CType(frm1.AlarmGrid, DataGrid).TableStyles(0).GridColumnStyles(7).Width = 100
-        CType(frm1.AlarmGrid, DataGrid).TableStyles(0).GridColumnStyles(8).Width = 170
+        frm1.AlarmGrid.TableStyles(0).GridColumnStyles(0).Width = 200
+        frm1.AlarmGrid.TableStyles(0).GridColumnStyles(1).Width = 100
+        frm1.AlarmGrid.TableStyles(0).GridColumnStyles(2).Width = 160
+        frm1.AlarmGrid.TableStyles(0).GridColumnStyles(3).Width = 160
+        frm1.AlarmGrid.TableStyles(0).GridColumnStyles(4).Width = 110
+        frm1.AlarmGrid.TableStyles(0).GridColumnStyles(5).Width = 110
+        frm1.AlarmGrid.TableStyles(0).GridColumnStyles(6).Width = 100
+        frm1.AlarmGrid.TableStyles(0).GridColumnStyles(7).Width = 100
+        frm1.AlarmGrid.TableStyles(0).GridColumnStyles(8).Width = 170
         ' ==================================================
         frm1.CheckBoxAutoBottom.Checked = True
 
@@ -977,10 +977,10 @@ Module DataGridModules
         ' and let it displays the table that
         ' we added to the dataset
 
-        CType(PMACSalarm.DefInstance.AlarmGridFirstLine, DataGrid).SetDataBinding(Variables.DatasetForAlarmDataDum, "AlarmDataTableToBindDum")
+        PMACSalarm.DefInstance.AlarmGridFirstLine.SetDataBinding(Variables.DatasetForAlarmDataDum, "AlarmDataTableToBindDum")
         ' The same header table is bound to both alarm header grids, so the rows added below show
         ' in both.
-        CType(frm1.AlarmGridFirstLine, DataGrid).SetDataBinding(Variables.DatasetForAlarmDataDum, "AlarmDataTableToBindDum")
+        frm1.AlarmGridFirstLine.SetDataBinding(Variables.DatasetForAlarmDataDum, "AlarmDataTableToBindDum")
         Dim rowAlarmDum As DataRow = Variables.TableAlarmDataDum.NewRow()
         rowAlarmDum.Item(0) = "     Date & Time"
         rowAlarmDum.Item(1) = "Microsecond"
@@ -1258,8 +1258,8 @@ Module DataGridModules
         Variables.TableAlarmData.Rows.Add(rowAlarm)
         If (Variables.DatasetForAlarmData.DataSetName Is "NewDataSet") Then Variables.DatasetForAlarmDataDum = New DataSet()
 
-        CType(PMACSalarm.DefInstance.AlarmGrid, DataGrid).SetDataBinding(Variables.DatasetForAlarmData, "AlarmDataTableToBind")
-        CType(frm1.AlarmGrid, DataGrid).SetDataBinding(Variables.DatasetForAlarmData, "AlarmDataTableToBind")
+        PMACSalarm.DefInstance.AlarmGrid.SetDataBinding(Variables.DatasetForAlarmData, "AlarmDataTableToBind")
+        frm1.AlarmGrid.SetDataBinding(Variables.DatasetForAlarmData, "AlarmDataTableToBind")
 
         ' Only the PMACSalarm checkbox is read here, and it scrolls both alarm grids. The
         ' CheckBoxAutoBottom on frm1 has no effect in this routine.
