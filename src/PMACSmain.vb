@@ -199,11 +199,7 @@ Partial Friend Class PMACSmain
         Next
         ' FileClose flushes the buffered lines to disk.
         FileClose(3)
-        Dim datafile As Integer
-        datafile = 3
-        Dim fileNum As Integer
-        fileNum = 3
-        i = ShowData(datafile, fileNum)
+        i = ShowData(3, 3)
     End Sub
 
     Public Sub mnuSERun_Popup(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles mnuSERun.Popup

@@ -157,24 +157,13 @@ Friend Class PMACSstartup
         TimerCheckGfNoWait.Enabled = True
 
         Variables.Shore.ShoreState = 1
-        'save the shoredata to database
-        Dim FunctionReturnValue As Integer
-        Dim SSIzeofData As Integer
-        ' Shore data uses 2 for both the save size and the show flag; science data below uses 1
-        ' for both.
-        SSIzeofData = 2
-        rc = (EMS.SaveData(SSIzeofData))
-        SSIzeofData = 2
-        Dim Showflag As Integer
-        Showflag = 2
-        rc = (EMS.ShowData(SSIzeofData, Showflag))
         'save the sciencedata to database
-        Dim SNIzeofData As Integer
-        SNIzeofData = 1
-        FunctionReturnValue = EMS.SaveData(SNIzeofData)
-        SNIzeofData = 1
-        Showflag = 1
-        FunctionReturnValue = EMS.ShowData(SNIzeofData, Showflag)
+        Dim FunctionReturnValue As Integer
+        rc = (EMS.SaveData(2))
+        rc = (EMS.ShowData(2, 2))
+        'save the shoredata to database
+        FunctionReturnValue = EMS.SaveData(1)
+        FunctionReturnValue = EMS.ShowData(1, 1)
 
         'Do State Estimation
         rc = EMS.StateEstimation(Variables.SSV(Variables.SNSize), Variables.SSI(Variables.SNSize), Variables.SNV(Variables.SNSize))
